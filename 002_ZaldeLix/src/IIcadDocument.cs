@@ -65,5 +65,22 @@ namespace ZaldeLix
         void Regen([In] ZcWhichViewport Viewports = ZcWhichViewport.zcActiveViewport);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60020054)]
         void LoadShapeFile([MarshalAs(UnmanagedType.BStr), In] string FileName);
+        /// <summary>
+        /// SelectionSets holds the drawing's named selection sets; Active tells whether this is the
+        /// active drawing. Their DispIds and slots are not in these sources; they are declared last
+        /// so the slots above keep their places.
+        /// </summary>
+        [DispId(0x60020010)]
+        ZaldelixSelectionSets SelectionSets
+        {
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60020010)][return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        [DispId(0x60020011)]
+        bool Active
+        {
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60020011)]
+            get;
+        }
     }
 }

@@ -101,5 +101,17 @@ namespace ZaldeLix
 
         [DispId(1610809373)]
         void Update();
+
+        /// <summary>
+        /// The text the entity shows. Its DispId and slot are not in these sources; it is
+        /// declared last so the slots above keep their places.
+        /// </summary>
+        [DispId(1610874880)]
+        string TextString
+        {
+            [DispId(1610874880)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
     }
 }

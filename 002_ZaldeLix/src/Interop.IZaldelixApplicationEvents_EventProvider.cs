@@ -611,9 +611,8 @@ namespace ZaldeLix
 
         public void Dispose() 
         {
-            Finalize();
-            // Suppressing finalization after the explicit Finalize call keeps the garbage
-            // collector from running it a second time for this instance.
+            // The class overrides no finalizer, so as in the other providers only finalization
+            // is suppressed; sinks stay advised until their handlers are removed.
             GC.SuppressFinalize(this);
         }
 

@@ -94,6 +94,23 @@ namespace ZaldeLix
         void ScaleEntity([In, MarshalAs(UnmanagedType.Interface)] ZaldelixPoint BasePoint, [In] double ScaleFactor);
         [DispId(0x60020023), MethodImpl(MethodImplOptions.InternalCall)]
         void TransformBy([In, MarshalAs(UnmanagedType.Interface)] ZaldelixMatrix Matrix);
+        /// <summary>
+        /// Name and Count come last because their DispIds and slots are not in these sources; the
+        /// slots above keep their places. Count is the number of entities in the set.
+        /// </summary>
+        [DispId(0x60020001)]
+        string Name
+        {
+            [DispId(0x60020001), MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        [DispId(0x60020002)]
+        int Count
+        {
+            [DispId(0x60020002), MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+        }
     }
 
 

@@ -150,6 +150,15 @@ namespace ZaldeLix
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(1610743865)]
         public virtual extern bool MPrint([In()] [MarshalAs(UnmanagedType.BStr)] string sFilePath);
+        
+        [DispId(1610743809)]
+        public virtual extern ZaldelixDocument ActiveDocument
+        {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [DispId(1610743809)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
     
     [ComImport()]

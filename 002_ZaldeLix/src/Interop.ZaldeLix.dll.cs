@@ -90,6 +90,17 @@ namespace ZaldeLix
         void SetAppForMPrint([In] bool bForMPrint);
         [DispId(0x60020039), MethodImpl(MethodImplOptions.InternalCall)]
         bool MPrint([In, MarshalAs(UnmanagedType.BStr)] string sFilePath);
+        /// <summary>
+        /// The drawing the user works in. Its DispId and slot are not in these sources; it is
+        /// declared last so the slots above keep their places.
+        /// </summary>
+        [DispId(0x60020001)]
+        ZaldelixDocument ActiveDocument
+        {
+            [DispId(0x60020001), MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 
     /// <summary>

@@ -142,5 +142,20 @@ namespace ZaldeLix
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(0x60020036)]
         public extern virtual ZaldelixSelectionSet PickfirstSelectionSet();
+        [DispId(0x60020010)]
+        public extern virtual ZaldelixSelectionSets SelectionSets
+        {
+            [return: MarshalAs(UnmanagedType.Interface)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(0x60020010)]
+            get;
+        }
+        [DispId(0x60020011)]
+        public extern virtual bool Active
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(0x60020011)]
+            get;
+        }
     }
 }
