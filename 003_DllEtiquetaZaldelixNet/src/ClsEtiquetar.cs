@@ -32,7 +32,7 @@ namespace DllEtiquetaZaldelixNet {
             }
 
             MiJuegoSeleccion = llapp.ActiveDocument.SelectionSets.Add("Todos");
-            MiJuegoSeleccion.Select(VBZWA.ZcSelectionSetType.zwcSelectionSetAll);
+            MiJuegoSeleccion.Select(VBZWA.ZcSelectionSetType.zcSelectionSetAll);
             // Reading Count has no use beyond forcing the set to be evaluated; the value is
             // discarded.
             _ = MiJuegoSeleccion.Count;
