@@ -100,7 +100,7 @@ Public Class frmPrincipal
     ''' reappears.
     ''' </summary>
     Private Sub AbreManual()
-        Dim FrmOpcionManual As New xFrmCuantificadorManual
+        Dim FrmOpcionManual As New frmGenCuantificadorManual
         Me.Hide()
         FrmOpcionManual.Sistema = mSistema
         FrmOpcionManual.ShowDialog()

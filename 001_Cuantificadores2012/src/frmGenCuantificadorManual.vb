@@ -22,6 +22,12 @@ Public Class frmGenCuantificadorManual
         End Set
     End Property
     Private mObjExcel As Object
+    Private mSistema As String
+    Public WriteOnly Property Sistema() As String
+        Set(value As String)
+            mSistema = value
+        End Set
+    End Property
     ''' <summary>
     ''' True only while a VDraw command is taking input. During that time Panel1_MouseEnter disables
     ''' the panel and shows the No cursor, so each caller re-enables the panel and restores the

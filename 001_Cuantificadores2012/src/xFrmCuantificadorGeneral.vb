@@ -565,6 +565,17 @@ Public Class xFrmCuantificadorGeneral
         mAutocadApp.update()
     End Sub
 
+    ''' <summary>
+    ''' A minimized CAD window is maximized (AutoCAD's WindowState: 2 minimized, 3 maximized) so its
+    ''' command line can be answered; a CAD without WindowState is left as it is.
+    ''' </summary>
+    Private Sub VerificaMaximizado()
+        Try
+            If mAutocadApp.WindowState = 2 Then mAutocadApp.WindowState = 3
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Function Selecciona() As Object
         LimpiaPlano()
         AppActivate(mAutocadApp.Caption)

@@ -1,5 +1,5 @@
 // STAND-IN for DevExpress.XtraEditors (DevExpress WinForms), over plain WinForms: the form, button,
-// label, combo, progress bar and split container Cuantificadores2012's forms use, with the
+// label, text box, combo, progress bar and split container Cuantificadores2012's forms use, with the
 // repository and mask types their designers name.
 using System;
 using System.Collections.Generic;
@@ -13,6 +13,8 @@ namespace DevExpress.XtraEditors
     public class XtraForm : Form { }
 
     public class SimpleButton : Button { }
+
+    public class TextEdit : TextBox { }
 
     public class LabelControl : Label
     {
