@@ -14,6 +14,7 @@ using System.IO;
 using System.Linq;
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
+using System.Windows.Forms;
 using PlainDrawing;
 
 namespace CadStandIn
@@ -60,6 +61,13 @@ namespace CadStandIn
             }
         }
 
+        /// <summary>The window's state as AutoCAD numbers it: 1 normal, 2 minimized, 3 maximized.</summary>
+        public int WindowState
+        {
+            get { Alive(); return Window.WindowState == FormWindowState.Minimized ? 2 : Window.WindowState == FormWindowState.Maximized ? 3 : 1; }
+            set { Alive(); Window.WindowState = value == 2 ? FormWindowState.Minimized : value == 3 ? FormWindowState.Maximized : FormWindowState.Normal; }
+        }
+
         public void Update()
         {
             Alive();
@@ -92,7 +100,7 @@ namespace CadStandIn
         }
     }
 
-    public class CadDocument
+    public partial class CadDocument
     {
         internal readonly CadApplication App;
         internal readonly Drawing Drawing;
@@ -129,7 +137,7 @@ namespace CadStandIn
             App.Update();
         }
 
-        internal CadEntity Wrap(Entity e) { return new CadEntity(this, e); }
+        internal CadEntity Wrap(Entity e) { return e.Kind == "TEXT" ? new CadText(this, e) : new CadEntity(this, e); }
     }
 
     public class CadModelSpace : IEnumerable
@@ -182,7 +190,7 @@ namespace CadStandIn
         public IEnumerator GetEnumerator() { return doc.Drawing.Layers.Select(l => new CadLayer(l)).ToList().GetEnumerator(); }
     }
 
-    public class CadSelectionSets : IEnumerable
+    public partial class CadSelectionSets : IEnumerable
     {
         readonly CadDocument doc;
         internal readonly List<CadSelectionSet> Sets = new List<CadSelectionSet>();
@@ -215,7 +223,7 @@ namespace CadStandIn
         public IEnumerator GetEnumerator() { return Sets.ToList().GetEnumerator(); }
     }
 
-    public class CadSelectionSet : IEnumerable
+    public partial class CadSelectionSet : IEnumerable
     {
         readonly CadDocument doc;
         readonly List<Entity> items = new List<Entity>();
