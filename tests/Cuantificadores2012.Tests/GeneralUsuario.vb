@@ -20,7 +20,7 @@ Friend Class GeneralUsuario
         "POLYLINE|pts=0,0;5,0;5,4;0,4|closed=1|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:1;1000:A-LOSA" & vbLf &
         "CIRCLE|center=8,8|radius=1|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:1;1000:P-PUERTA" & vbLf &
         "LINE|pts=6,0;7,0|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:2;1000:P-PUERTA" & vbLf &
-        "TEXT|at=1,5|height=0.5|text=Ver detalle |xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:1;1000:T-NOTA" & vbLf &
+        "TEXT|at=1,5|height=0.5|text=Ver detalle|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:1;1000:T-NOTA" & vbLf &
         "LINE|layer=OCULTA|pts=0,6;9,6|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:4;1000:L-MURO" & vbLf &
         "LINE|pts=0,7;2,7" & vbLf
 
@@ -49,18 +49,21 @@ Friend Class GeneralUsuario
     ''' <summary>Opens the General quantifier from the main menu, runs the steps on it and closes it.</summary>
     Friend Sub EnGeneral(ByVal Pasos As Action(Of xFrmCuantificadorGeneral))
         Dim Menu As New frmPrincipal With {.SeInvocaPu = True}
-        Dim Hecho As Boolean = False
+        Dim Hecho As Boolean = False, Fallo As Exception = Nothing
         Menu.Show()
         Cuando("Cuantificador General", Sub(f)
-                                                     Try
-                                                         Pasos(CType(f, xFrmCuantificadorGeneral))
-                                                         Hecho = True
-                                                     Finally
-                                                         f.Close()
-                                                     End Try
-                                                 End Sub)
+                                            Try
+                                                Pasos(CType(f, xFrmCuantificadorGeneral))
+                                                Hecho = True
+                                            Catch ex As Exception
+                                                Fallo = ex
+                                            Finally
+                                                f.Close()
+                                            End Try
+                                        End Sub)
         Opcion(Menu, "Cuantificador General").PerformClick()
         Menu.Close()
+        If Fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Fallo).Throw()
         Assert.True(Hecho, "the General quantifier did not open from the menu")
     End Sub
 
