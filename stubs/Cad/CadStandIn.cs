@@ -85,6 +85,8 @@ namespace CadStandIn
 
     public class CadDocuments
     {
+        /// <summary>One model per drawing file, shared by both application classes.</summary>
+        static readonly Dictionary<string, Drawing> Loaded = new Dictionary<string, Drawing>();
         readonly CadApplication app;
         internal CadDocuments(CadApplication app) { this.app = app; }
 
@@ -93,7 +95,9 @@ namespace CadStandIn
         public CadDocument Open(string Name)
         {
             if (Path.DirectorySeparatorChar == '/') Name = Name.Replace('\\', '/');
-            var d = new CadDocument(app, Drawing.Load(Name));
+            Drawing model;
+            if (!Loaded.TryGetValue(Path.GetFullPath(Name), out model)) Loaded[Path.GetFullPath(Name)] = model = Drawing.Load(Name);
+            var d = new CadDocument(app, model);
             app.Open.Add(d);
             if (app.Window != null) app.Update();
             return d;
