@@ -4,7 +4,8 @@
 // serving late-bound only the members the program calls. It "runs" while the environment variable
 // CAD_STANDIN_DRAWING names the drawing it has open (its window shows that drawing); unset, creating
 // it fails as GetObject does when no CAD runs. Once that setting names another drawing or none, the
-// instance counts as closed and every call to it fails, as a call to a CAD that has quit does.
+// instance counts as closed and every call to it fails, as a call to a CAD that has quit does (the
+// program's GetObject, stubs/VbRuntime, asks the application's Name to tell whether it still runs).
 // Its command line (Utility.GetString) and on-screen pick (SelectOnScreen) are small dialogs.
 using System;
 using System.Collections;

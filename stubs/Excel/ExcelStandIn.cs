@@ -2,11 +2,12 @@
 // quantifier (Conectar Excel, EscribeExcel) reach with GetObject(, "excel.application"). Not Excel:
 // it "runs" while the environment variable EXCEL_STANDIN_WORKBOOK names a folder, its workbook; unset,
 // creating it fails as GetObject does when no Excel runs, and once the setting changes the instance
-// counts as closed. Each sheet is a plain text file <sheet name>.txt in that folder, one line a row,
-// cells separated by tabs; to add a sheet, create its (empty) file. A written cell is saved to its
-// file at once, so the result can be read while the program runs. Serves the members the programs
-// call: Worksheets(name).Activate, Cells(row, col).Value, ActiveCell (Row, Column, Offset, Activate)
-// and WindowState; a row or column below 1 raises the COMException (0x800A03EC) that Excel raises.
+// counts as closed (its Name then fails, which the program's GetObject, stubs/VbRuntime, checks).
+// Each sheet is a plain text file <sheet name>.txt in that folder, one line a row, cells separated
+// by tabs; to add a sheet, create its (empty) file. A written cell is saved to its file at once, so
+// the result can be read while the program runs. Serves the members the programs call:
+// Worksheets(name).Activate, Cells(row, col).Value, ActiveCell (Row, Column, Offset, Activate) and
+// WindowState; a row or column below 1 raises the COMException (0x800A03EC) that Excel raises.
 using System;
 using System.Collections.Generic;
 using System.Globalization;

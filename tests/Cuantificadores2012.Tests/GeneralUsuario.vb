@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Plays the user of the General quantifier: opens it from the main menu (behind the start check,
 ''' as clsInicio does once the key is right), answers the dialogs that the stand-in CAD opens (its
@@ -101,7 +98,7 @@ Friend Class GeneralUsuario
         Dim Tabla = Controles(Of DataGridView)(Grid).Single()
         Tabla.CurrentCell = Tabla.Rows(Fila).Cells(0)
         Dim e As New DataGridViewCellMouseEventArgs(0, Fila, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tabla, {e})
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {e})
     End Sub
 
     Friend Shared Function Filas(ByVal Grid As DevExpress.XtraGrid.GridControl) As List(Of DataRow)
@@ -130,7 +127,7 @@ Friend Class GeneralUsuario
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
-                Mensajes.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) CStr(c.GetValue(f)))))
+                Mensajes.Add(String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) CStr(c.GetValue(f)))))
                 f.Close()
             ElseIf Respuestas.Count > 0 AndAlso f.Text = Respuestas.Peek().Key Then
                 Dim Accion = Respuestas.Dequeue().Value
