@@ -675,6 +675,7 @@ Partial Class frmGenCuantificadorManual
         Me.ClientSize = New System.Drawing.Size(850, 466)
         Me.Controls.Add(Me.VDraw)
         Me.Controls.Add(Me.Panel1)
+        Me.KeyPreview = True
         Me.Name = "frmGenCuantificadorManual"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Mellenor Cuantificador Manual"

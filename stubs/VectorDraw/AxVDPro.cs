@@ -90,6 +90,7 @@ namespace AxVDProLib
         {
             Cancel();
             var t = take = new Take { Want = want, Select = select };
+            ReleaseCapture(FindForm());
             Focus();
             while (!t.Done && !IsDisposed && FindForm() != null)
             {
@@ -99,6 +100,14 @@ namespace AxVDProLib
             if (take == t) take = null;
             Invalidate();
             return t;
+        }
+
+        /// <summary>A command started from a button's click would otherwise leave the mouse with that button.</summary>
+        static void ReleaseCapture(Control c)
+        {
+            if (c == null) return;
+            if (c.Capture) c.Capture = false;
+            foreach (Control child in c.Controls) ReleaseCapture(child);
         }
 
         internal void Cancel()
