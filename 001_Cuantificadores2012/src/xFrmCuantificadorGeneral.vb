@@ -566,14 +566,11 @@ Public Class xFrmCuantificadorGeneral
     End Sub
 
     ''' <summary>
-    ''' A minimized CAD window is maximized (AutoCAD's WindowState: 2 minimized, 3 maximized) so its
-    ''' command line can be answered; a CAD without WindowState is left as it is.
+    ''' A minimized CAD window is maximized (WindowState: 2 minimized, 3 maximized) so that its
+    ''' command line can be answered.
     ''' </summary>
     Private Sub VerificaMaximizado()
-        Try
-            If mAutocadApp.WindowState = 2 Then mAutocadApp.WindowState = 3
-        Catch ex As Exception
-        End Try
+        If mAutocadApp.WindowState = 2 Then mAutocadApp.WindowState = 3
     End Sub
 
     Private Function Selecciona() As Object
