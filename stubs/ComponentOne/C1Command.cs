@@ -89,7 +89,7 @@ namespace C1.Win.C1Command
 
     public class C1ToolBar : ToolStrip
     {
-        public C1ToolBar() { GripStyle = ToolStripGripStyle.Hidden; }
+        public C1ToolBar() { GripStyle = ToolStripGripStyle.Hidden; Font = DefaultFont; }
         public List<C1CommandLink> CommandLinks { get; } = new List<C1CommandLink>();
         public C1CommandHolder CommandHolder { get; set; }
         public Color BackHiColor { get; set; }
