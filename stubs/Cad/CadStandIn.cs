@@ -3,8 +3,8 @@
 // Not either product: one plain CAD over the shared plain text drawing format (stubs/Drawing),
 // serving late-bound only the members the program calls. It "runs" while the environment variable
 // CAD_STANDIN_DRAWING names the drawing it has open (its window shows that drawing); unset, creating
-// it fails as GetObject does when no CAD runs. Once that setting names another drawing or none, the
-// instance counts as closed and every call to it fails, as a call to a CAD that has quit does (the
+// it fails as GetObject does when no CAD runs. Once that setting names another drawing or none, or
+// its window is closed, the instance has quit and every call to it fails, as with a real CAD (the
 // program's GetObject, stubs/VbRuntime, asks the application's Name to tell whether it still runs).
 // Its command line (Utility.GetString) and on-screen pick (SelectOnScreen) are small dialogs.
 using System;
@@ -41,8 +41,9 @@ namespace CadStandIn
 
         internal void Alive()
         {
-            if (Environment.GetEnvironmentVariable(Setting) == started) return;
-            if (!Window.IsDisposed) Window.Close();
+            bool closed = Window != null && Window.IsDisposed;
+            if (Environment.GetEnvironmentVariable(Setting) == started && !closed) return;
+            if (Window != null && !closed) Window.Close();
             throw new COMException("The RPC server is unavailable.", unchecked((int)0x800706BA));
         }
 

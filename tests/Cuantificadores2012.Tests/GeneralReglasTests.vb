@@ -62,6 +62,7 @@ Public Class GeneralReglasTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Nothing)
         Forma.Dispose()
+        GeneralUsuario.Cerrar()
         File.Delete(Dibujo)
     End Sub
 End Class

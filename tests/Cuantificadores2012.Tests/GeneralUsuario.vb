@@ -146,9 +146,17 @@ Friend Class GeneralUsuario
         Next
     End Sub
 
+    ''' <summary>Closes the windows a test leaves open, such as the stand-in CAD's.</summary>
+    Friend Shared Sub Cerrar()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Reloj.Stop()
         Reloj.Dispose()
+        Cerrar()
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Nothing)
         Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Nothing)
         Directory.Delete(Carpeta, True)
