@@ -92,8 +92,6 @@ namespace CadStandIn
         readonly CadApplication app;
         internal CadDocuments(CadApplication app) { this.app = app; }
 
-        public int Count { get { return app.Open.Count; } }
-
         public CadDocument Open(string Name)
         {
             if (Path.DirectorySeparatorChar == '/') Name = Name.Replace('\\', '/');
@@ -123,7 +121,6 @@ namespace CadStandIn
         }
 
         public string Name { get { return Path.GetFileName(Drawing.FileName); } }
-        public string FullName { get { return Drawing.FileName; } }
         public bool Active { get { return App.ActiveDocument == this; } }
         public CadModelSpace ModelSpace { get; }
         public CadSelectionSets SelectionSets { get; }
@@ -146,24 +143,20 @@ namespace CadStandIn
         internal CadEntity Wrap(Entity e) { return e.Kind == "TEXT" ? new CadText(this, e) : new CadEntity(this, e); }
     }
 
-    public class CadModelSpace : IEnumerable
+    public class CadModelSpace
     {
         readonly CadDocument doc;
         internal CadModelSpace(CadDocument doc) { this.doc = doc; }
-
-        public int Count { get { return doc.Drawing.Entities.Count; } }
 
         [IndexerName("Item")]
         public CadEntity this[int Index]
         {
             get
             {
-                if (Index < 0 || Index >= Count) throw new COMException("Invalid index.", unchecked((int)0x8002000B));
+                if (Index < 0 || Index >= doc.Drawing.Entities.Count) throw new COMException("Invalid index.", unchecked((int)0x8002000B));
                 return doc.Wrap(doc.Drawing.Entities[Index]);
             }
         }
-
-        public IEnumerator GetEnumerator() { return doc.Drawing.Entities.Select(doc.Wrap).ToList().GetEnumerator(); }
     }
 
     public class CadLayer
@@ -171,10 +164,10 @@ namespace CadStandIn
         readonly Layer layer;
         internal CadLayer(Layer layer) { this.layer = layer; }
         public string Name { get { return layer.Name; } }
-        public bool LayerOn { get { return layer.On; } set { layer.On = value; } }
+        public bool LayerOn { get { return layer.On; } }
     }
 
-    public class CadLayers : IEnumerable
+    public class CadLayers
     {
         readonly CadDocument doc;
         internal CadLayers(CadDocument doc) { this.doc = doc; }
@@ -192,8 +185,6 @@ namespace CadStandIn
                 return new CadLayer(l);
             }
         }
-
-        public IEnumerator GetEnumerator() { return doc.Drawing.Layers.Select(l => new CadLayer(l)).ToList().GetEnumerator(); }
     }
 
     public partial class CadSelectionSets : IEnumerable

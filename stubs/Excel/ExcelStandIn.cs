@@ -95,7 +95,6 @@ namespace ExcelStandIn
             rows = File.ReadAllLines(path).Select(l => l.Split('\t').ToList()).ToList();
         }
 
-        public string Name { get { return Path.GetFileNameWithoutExtension(path); } }
         public void Activate() { app.Activate(this); }
 
         internal object Get(int r, int c)

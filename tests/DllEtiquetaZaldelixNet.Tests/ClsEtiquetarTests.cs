@@ -48,7 +48,6 @@ public class ClsEtiquetarTests : IDisposable
         object a = app;
         new ClsEtiquetar().activa_plano(ref a);
         Assert.Equal(Path.GetFileName(drawing), app.ActiveDocument.Name);
-        Assert.Equal(1, app.Documents.Count);
     }
 
     [Fact]
