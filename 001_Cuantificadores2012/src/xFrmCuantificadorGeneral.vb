@@ -565,6 +565,14 @@ Public Class xFrmCuantificadorGeneral
         mAutocadApp.update()
     End Sub
 
+    ''' <summary>
+    ''' A minimized CAD window is maximized (WindowState: 2 minimized, 3 maximized) so that its
+    ''' command line can be answered.
+    ''' </summary>
+    Private Sub VerificaMaximizado()
+        If mAutocadApp.WindowState = 2 Then mAutocadApp.WindowState = 3
+    End Sub
+
     Private Function Selecciona() As Object
         LimpiaPlano()
         AppActivate(mAutocadApp.Caption)
