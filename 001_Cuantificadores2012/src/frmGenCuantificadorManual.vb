@@ -177,6 +177,7 @@ Public Class frmGenCuantificadorManual
         cmbCapas.SelectedIndex = cmbCapas.FindStringExact("Mellenor", 0, "capa")
         If cmbCapas.SelectedIndex = -1 Then
             VDraw.ActiveDocument.Layers.Add("Mellenor")
+            Dt.Rows.Add("Mellenor")
             VDraw.ActiveDocument.ActiveLayer = "Mellenor"
             cmbCapas.Text = "Mellenor"
         End If

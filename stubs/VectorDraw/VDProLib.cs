@@ -289,8 +289,9 @@ namespace VDProLib
         public void Preview()
         {
             using (var page = Page())
-            using (var f = new Form { Text = "Presentación preliminar", Size = new Size(900, 720), StartPosition = FormStartPosition.CenterParent })
+            using (var f = new Form { Text = "Presentación preliminar", Size = new Size(900, 720), StartPosition = FormStartPosition.CenterParent, KeyPreview = true })
             {
+                f.KeyDown += (o, e) => { if (e.KeyCode == Keys.Escape) f.Close(); };
                 f.Controls.Add(new PictureBox { Dock = DockStyle.Fill, Image = page, SizeMode = PictureBoxSizeMode.Zoom, BackColor = Color.Gray });
                 f.ShowDialog(doc.Owner.FindForm());
             }
