@@ -88,7 +88,7 @@ namespace AxVDProLib
         /// <summary>Waits, pumping messages, for Want clicks (0: until right-click or Enter).</summary>
         internal Take TakePoints(int want, bool select)
         {
-            Cancel();
+            EndCommand();
             var t = take = new Take { Want = want, Select = select };
             ReleaseCapture(FindForm());
             Focus();
@@ -110,16 +110,22 @@ namespace AxVDProLib
             foreach (Control child in c.Controls) ReleaseCapture(child);
         }
 
+        /// <summary>Ends the command or mode in course and drops the selection.</summary>
         internal void Cancel()
+        {
+            EndCommand();
+            doc.Selection.Items.Clear();
+        }
+
+        void EndCommand()
         {
             if (take != null) { take.Cancelled = take.Done = true; take = null; }
             mode = DragMode.None;
             dragFrom = null;
-            doc.Selection.Items.Clear();
             Invalidate();
         }
 
-        internal void SetMode(DragMode m) { Cancel(); mode = m; }
+        internal void SetMode(DragMode m) { EndCommand(); mode = m; }
 
         void Finish() { if (take != null) { take.Done = true; take = null; Invalidate(); } }
 
