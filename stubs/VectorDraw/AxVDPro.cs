@@ -29,7 +29,7 @@ namespace AxVDProLib
 
     public class AxVDPro : Control, ISupportInitialize
     {
-        public enum DragMode { None, Pan, Rotate }
+        internal enum DragMode { None, Pan, Rotate }
 
         internal class Take
         {
