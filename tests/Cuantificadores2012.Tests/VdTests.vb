@@ -148,6 +148,19 @@ Public Class VdTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Suprimir_EnElDibujo_BorraLaSeleccionTrasLaPregunta()
+        Using u As New VdUsuario
+            u.EnVd(Sub(f)
+                       f.VDraw.ActiveDocument.Selections(0).SelectAtPoint(New Object() {5, 0, 0})
+                       Dim Tecla = Message.Create(f.VDraw.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)
+                       GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.VDraw, {Tecla})
+                       Assert.Contains("¿Confirma la eliminación", u.Mensajes.Last())
+                       Assert.Equal(3, f.VDraw.ActiveDocument.Entities.Count)
+                   End Sub)
+        End Using
+    End Sub
+
     ''' <summary>Makes the grid row of a layer the current one, as a click on it does.</summary>
     Private Shared Function Fila(ByVal Capas As Form, ByVal Capa As String) As DataGridView
         Dim Tabla = GeneralUsuario.Controles(Of DataGridView)(Capas).Single()
