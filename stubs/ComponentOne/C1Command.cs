@@ -11,7 +11,7 @@ using System.Windows.Forms;
 namespace C1.Win.C1Command
 {
     [Flags] public enum ButtonLookFlags { Default = 0, Text = 1, Image = 2 }
-    public enum VisualStyle { Custom, System, Classic, Office2007Blue, Office2010Blue }
+    public enum VisualStyle { Custom }
 
     public class ClickEventArgs : EventArgs
     {

@@ -10,7 +10,7 @@ using System.Windows.Forms;
 namespace C1.Win.C1List
 {
     public enum DropdownPositionEnum { Default, LeftDown, RightDown, LeftUp, RightUp }
-    public enum LineStyleEnum { None, Single, Raised, Inset, Double }
+    public enum LineStyleEnum { None }
 
     public class RowDivider
     {

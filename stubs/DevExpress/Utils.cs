@@ -2,6 +2,6 @@
 namespace DevExpress.Utils
 {
     public enum DefaultBoolean { True, False, Default }
-    public enum FormatType { None, Numeric, DateTime, Custom }
-    public enum HorzAlignment { Default, Near, Center, Far }
+    public enum FormatType { None, Numeric }
+    public enum HorzAlignment { Default, Far }
 }

@@ -10,9 +10,9 @@ using System.Windows.Forms;
 
 namespace DevExpress.XtraBars
 {
-    public enum BarItemVisibility { Always, Never, OnlyInCustomizing, OnlyInRuntime }
-    public enum BarDockStyle { None, Left, Top, Right, Bottom, Standalone }
-    [Flags] public enum BarCanDockStyle { None = 0, Floating = 1, Left = 2, Top = 4, Right = 8, Bottom = 16, Standalone = 32, All = 63 }
+    public enum BarItemVisibility { Always, Never }
+    public enum BarDockStyle { None, Top, Bottom }
+    public enum BarCanDockStyle { All, Bottom }
 
     public class ItemClickEventArgs : EventArgs
     {
