@@ -11,7 +11,7 @@ using System.Windows.Forms;
 namespace C1.Win.C1Command
 {
     [Flags] public enum ButtonLookFlags { Default = 0, Text = 1, Image = 2 }
-    public enum VisualStyle { Custom, System, Classic, Office2007Blue, Office2010Blue }
+    public enum VisualStyle { Custom }
 
     public class ClickEventArgs : EventArgs
     {
@@ -89,7 +89,7 @@ namespace C1.Win.C1Command
 
     public class C1ToolBar : ToolStrip
     {
-        public C1ToolBar() { GripStyle = ToolStripGripStyle.Hidden; }
+        public C1ToolBar() { GripStyle = ToolStripGripStyle.Hidden; Font = DefaultFont; }
         public List<C1CommandLink> CommandLinks { get; } = new List<C1CommandLink>();
         public C1CommandHolder CommandHolder { get; set; }
         public Color BackHiColor { get; set; }
