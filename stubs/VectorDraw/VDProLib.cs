@@ -28,6 +28,7 @@ namespace VDProLib
 
         public string FileName { get { return Drawing.FileName; } }
         public bool IsModified() { return modified; }
+        /// <summary>Kept as set; the stand-in does not snap clicks.</summary>
         public int OsnapMode { get; set; }
 
         /// <summary>The layer new entities go on; naming a missing layer adds it.</summary>
