@@ -28,6 +28,7 @@ namespace VDProLib
 
         public string FileName { get { return Drawing.FileName; } }
         public bool IsModified() { return modified; }
+        /// <summary>Kept as set; the stand-in does not snap clicks.</summary>
         public int OsnapMode { get; set; }
 
         /// <summary>The layer new entities go on; naming a missing layer adds it.</summary>
@@ -289,8 +290,9 @@ namespace VDProLib
         public void Preview()
         {
             using (var page = Page())
-            using (var f = new Form { Text = "Presentación preliminar", Size = new Size(900, 720), StartPosition = FormStartPosition.CenterParent })
+            using (var f = new Form { Text = "Presentación preliminar", Size = new Size(900, 720), StartPosition = FormStartPosition.CenterParent, KeyPreview = true })
             {
+                f.KeyDown += (o, e) => { if (e.KeyCode == Keys.Escape) f.Close(); };
                 f.Controls.Add(new PictureBox { Dock = DockStyle.Fill, Image = page, SizeMode = PictureBoxSizeMode.Zoom, BackColor = Color.Gray });
                 f.ShowDialog(doc.Owner.FindForm());
             }
