@@ -30,13 +30,6 @@ Friend Class GeneralUsuario
     Sub New()
         Directory.CreateDirectory(Carpeta)
         File.WriteAllText(Dibujo, Plano)
-        ' Under the xunit runner the program's StartupPath is the runner's folder, not this one:
-        ' the templates that the program reads beside itself are put there too.
-        For Each Modelo In {"ModeloAt.dwg", "ModeloZw.dwg"}
-            If Not File.Exists(Path.Combine(Application.StartupPath, Modelo)) Then
-                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Modelo), Path.Combine(Application.StartupPath, Modelo))
-            End If
-        Next
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Dibujo)
         Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Nothing)
         AddHandler Reloj.Tick, AddressOf Atender
