@@ -8,6 +8,8 @@
 // the result can be read while the program runs. Serves the members the programs call:
 // Worksheets(name).Activate, Cells(row, col).Value, ActiveCell (Row, Column, Offset, Activate) and
 // WindowState; a row or column below 1 raises the COMException (0x800A03EC) that Excel raises.
+// The active cell starts at A1 of the first sheet, or where EXCEL_STANDIN_ACTIVECELL says (e.g. B2),
+// as a user would click it in Excel.
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -33,6 +35,12 @@ namespace ExcelStandIn
                 throw new COMException("Excel is not running: " + Setting + " names no workbook folder.", unchecked((int)0x800401E3));
             var first = Directory.GetFiles(folder, "*.txt").OrderBy(f => f, StringComparer.Ordinal).FirstOrDefault();
             if (first != null) active = Sheet(Path.GetFileNameWithoutExtension(first));
+            string cell = Environment.GetEnvironmentVariable("EXCEL_STANDIN_ACTIVECELL");
+            if (active != null && !string.IsNullOrEmpty(cell))
+            {
+                active.Column = char.ToUpperInvariant(cell[0]) - 'A' + 1;
+                active.Row = int.Parse(cell.Substring(1), CultureInfo.InvariantCulture);
+            }
         }
 
         void Alive()
