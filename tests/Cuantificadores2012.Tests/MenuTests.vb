@@ -48,7 +48,7 @@ Public Class MenuTests
         ' The form opens modally: a timer in its message loop looks at it and closes it.
         Dim Reloj As New Timer With {.Interval = 300}
         AddHandler Reloj.Tick, Sub()
-                                   Dim Modal = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Menu AndAlso f.Visible)
+                                   Dim Modal = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
                                    If Modal Is Nothing Then Return
                                    Reloj.Stop()
                                    Abierta = Modal.GetType().Name
