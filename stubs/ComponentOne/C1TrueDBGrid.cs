@@ -74,18 +74,29 @@ namespace C1.Win.C1TrueDBGrid
         {
             Columns = new C1DataColumnCollection(this);
             Controls.Add(table);
-            table.CellBeginEdit += (o, e) =>
+            table.CellBeginEdit += (o, e) => e.Cancel = !Antes(e.ColumnIndex);
+            // A check box's edit is its click: the grid doesn't toggle the box itself (its columns are
+            // read-only), the click does, framed by BeforeColEdit and AfterColEdit.
+            table.DataBindingComplete += (o, e) =>
             {
-                var b = new BeforeColEditEventArgs(e.ColumnIndex);
-                BeforeColEdit?.Invoke(this, b);
-                e.Cancel = b.Cancel;
+                foreach (DataGridViewColumn c in table.Columns) if (c is DataGridViewCheckBoxColumn) c.ReadOnly = true;
             };
-            // A check box's edit ends with its click, as the user sees it.
-            table.CurrentCellDirtyStateChanged += (o, e) =>
+            table.CellClick += (o, e) =>
             {
-                if (table.IsCurrentCellDirty && table.CurrentCell is DataGridViewCheckBoxCell) table.EndEdit();
+                if (e.RowIndex < 0 || !(table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) || CurrentRow == null || !Antes(e.ColumnIndex)) return;
+                string field = table.Columns[e.ColumnIndex].DataPropertyName;
+                CurrentRow[field] = !(CurrentRow[field] is bool && (bool)CurrentRow[field]);
+                CurrentRow.EndEdit();
+                AfterColEdit?.Invoke(this, new ColEventArgs(e.ColumnIndex));
             };
             table.CellEndEdit += (o, e) => AfterColEdit?.Invoke(this, new ColEventArgs(e.ColumnIndex));
+        }
+
+        bool Antes(int column)
+        {
+            var b = new BeforeColEditEventArgs(column);
+            BeforeColEdit?.Invoke(this, b);
+            return !b.Cancel;
         }
 
         public C1DataColumnCollection Columns { get; }

@@ -35,12 +35,14 @@ Public Class VdTests
     End Sub
 
     <Fact>
-    Public Sub Capas_ApagarTodas_MarcarTodas_CapaActual()
+    Public Sub Capas_Casilla_ApagarTodas_MarcarTodas_CapaActual()
         Using u As New VdUsuario
             u.EnVd(Sub(f)
                        Dim Capas = f.VDraw.ActiveDocument.Layers
                        u.Cuando("Capas", Sub(c)
                                              Dim Fg = CType(c, frmGenCapas)
+                                             Casilla(Fg, "MUROS")
+                                             Assert.True(Capas.FindName("MUROS").Frozen)
                                              Fg.btnApagarTodas.PerformClick()
                                              Assert.True(Capas.FindName("MUROS").Frozen And Capas.FindName("0").Frozen)
                                              Assert.False(Capas.FindName("Mellenor").Frozen)
@@ -61,9 +63,7 @@ Public Class VdTests
         Using u As New VdUsuario
             u.EnVd(Sub(f)
                        u.Cuando("Capas", Sub(c)
-                                             Dim Tabla = Fila(c, "Mellenor")
-                                             Tabla.CurrentCell = Tabla.CurrentRow.Cells("prender")
-                                             Assert.False(Tabla.BeginEdit(False))
+                                             Assert.True(Casilla(c, "Mellenor"))
                                              c.Close()
                                          End Sub)
                        VdUsuario.Comando(f, "Capas").PerformClick()
@@ -166,6 +166,14 @@ Public Class VdTests
         Dim Tabla = GeneralUsuario.Controles(Of DataGridView)(Capas).Single()
         Tabla.CurrentCell = Tabla.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("nombre").Value) = Capa).Cells("nombre")
         Return Tabla
+    End Function
+
+    ''' <summary>Clicks the on/off box of a layer; returns the box's value afterwards.</summary>
+    Private Shared Function Casilla(ByVal Capas As Form, ByVal Capa As String) As Boolean
+        Dim Tabla = Fila(Capas, Capa)
+        Tabla.CurrentCell = Tabla.CurrentRow.Cells("prender")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {New DataGridViewCellEventArgs(Tabla.CurrentCell.ColumnIndex, Tabla.CurrentCell.RowIndex)})
+        Return CBool(Tabla.CurrentCell.Value)
     End Function
 
 End Class
