@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Plays the user of the General quantifier: opens it from the main menu (behind the start check,
 ''' as clsInicio does once the key is right), answers the dialogs that the stand-in CAD opens (its
-''' command line and its on-screen pick) and the program's message boxes, which it reads and closes.
+''' command line and its on-screen pick) and the program's message boxes, which it reads and closes (Usuario).
 ''' Each test gets its own copy of the drawing and runs the CAD on it.
 ''' </summary>
 Friend Class GeneralUsuario
-    Implements IDisposable
+    Inherits Usuario
 
     ''' <summary>The drawing of issue 6's try: each tag on the objects it names.</summary>
     Friend Const Plano As String =
@@ -21,19 +21,10 @@ Friend Class GeneralUsuario
         "LINE|layer=OCULTA|pts=0,6;9,6|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:4;1000:L-MURO" & vbLf &
         "LINE|pts=0,7;2,7" & vbLf
 
-    Friend ReadOnly Carpeta As String = Path.Combine(Path.GetTempPath(), "general-" & Guid.NewGuid().ToString("N"))
-    Friend ReadOnly Dibujo As String = Path.Combine(Carpeta, "Obra.dwg")
-    Friend ReadOnly Mensajes As New List(Of String)
-    ReadOnly Respuestas As New Queue(Of KeyValuePair(Of String, Action(Of Form)))
-    ReadOnly Reloj As New System.Windows.Forms.Timer With {.Interval = 50}
-
     Sub New()
-        Directory.CreateDirectory(Carpeta)
-        File.WriteAllText(Dibujo, Plano)
+        MyBase.New("general-", "Obra.dwg", Plano)
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Dibujo)
         Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Nothing)
-        AddHandler Reloj.Tick, AddressOf Atender
-        Reloj.Start()
     End Sub
 
     ''' <summary>Opens the General quantifier from the main menu, runs the steps on it and closes it.</summary>
@@ -55,11 +46,6 @@ Friend Class GeneralUsuario
         Menu.Close()
         If Fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Fallo).Throw()
         Assert.True(Hecho, "the General quantifier did not open from the menu")
-    End Sub
-
-    ''' <summary>When a window with this title opens, does this in it.</summary>
-    Friend Sub Cuando(ByVal Titulo As String, ByVal Accion As Action(Of Form))
-        Respuestas.Enqueue(New KeyValuePair(Of String, Action(Of Form))(Titulo, Accion))
     End Sub
 
     ''' <summary>Types the answer on the CAD's command line.</summary>
@@ -99,44 +85,12 @@ Friend Class GeneralUsuario
         Return If(Tabla Is Nothing, New List(Of DataRow), Tabla.Rows.Cast(Of DataRow)().ToList())
     End Function
 
-    Friend Shared Function Controles(Of T As Control)(ByVal Padre As Control) As IEnumerable(Of T)
-        Return Padre.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is T, {CType(c, T)}, Controles(Of T)(c)))
-    End Function
-
-    Friend Shared Function Boton(ByVal f As Control, ByVal Texto As String) As Button
-        Return Controles(Of Button)(f).First(Function(b) b.Text = Texto)
-    End Function
-
-    Shared Function Opcion(ByVal f As Form, ByVal Texto As String) As ToolStripItem
-        Return Controles(Of ToolStrip)(f).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Text.Replace("&", "") = Texto)
-    End Function
-
-    ''' <summary>
-    ''' Message boxes are read and closed; the window the next answer waits for gets it; a stand-in
-    ''' dialog that nobody answers is cancelled, so that a wrong turn fails instead of hanging. While
-    ''' an answer runs (it may open dialogs in turn) another timer goes on answering.
-    ''' </summary>
-    Sub Atender(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Mensajes.Add(String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) CStr(c.GetValue(f)))))
-                f.Close()
-            ElseIf Respuestas.Count > 0 AndAlso f.Text = Respuestas.Peek().Key Then
-                Dim Accion = Respuestas.Dequeue().Value
-                Dim Otro As New System.Windows.Forms.Timer With {.Interval = 50}
-                AddHandler Otro.Tick, AddressOf Atender
-                Otro.Start()
-                Try
-                    Accion(f)
-                Finally
-                    Otro.Dispose()
-                End Try
-            ElseIf f.Modal AndAlso (f.Text = "Command line" OrElse f.Text = "Select objects") Then
-                Mensajes.Add("unanswered: " & f.Text)
-                f.DialogResult = DialogResult.Cancel
-            End If
-        Next
+    ''' <summary>A stand-in dialog that nobody answers is cancelled, so that a wrong turn fails instead of hanging.</summary>
+    Protected Overrides Sub Contestar(ByVal f As Form)
+        If f.Modal AndAlso (f.Text = "Command line" OrElse f.Text = "Select objects") Then
+            Mensajes.Add("unanswered: " & f.Text)
+            f.DialogResult = DialogResult.Cancel
+        End If
     End Sub
 
     ''' <summary>Closes the windows a test leaves open, such as the stand-in CAD's.</summary>
@@ -146,12 +100,9 @@ Friend Class GeneralUsuario
         Next
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Reloj.Stop()
-        Reloj.Dispose()
+    Public Overrides Sub Dispose()
         Cerrar()
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Nothing)
-        Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Nothing)
-        Directory.Delete(Carpeta, True)
+        MyBase.Dispose()
     End Sub
 End Class
