@@ -43,11 +43,14 @@ namespace VDProLib
         public vdSelections Selections { get { return new vdSelections(this); } }
         public vdPrinter Printer { get { return new vdPrinter(this); } }
 
+        /// <summary>Where the file dialogs open: the drawing's folder, or the current one.</summary>
+        string Folder { get { return string.IsNullOrEmpty(FileName) ? Environment.CurrentDirectory : Path.GetDirectoryName(Path.GetFullPath(FileName)); } }
+
         /// <summary>Loads a drawing; an empty name asks for it. False when the dialog is cancelled.</summary>
         public bool Open(string fileName, int flags, int mode)
         {
             if (string.IsNullOrEmpty(fileName))
-                using (var dlg = new OpenFileDialog { Filter = "Dibujos (*.dwg;*.vdf;*.dxf)|*.dwg;*.vdf;*.dxf|Todos los archivos (*.*)|*.*" })
+                using (var dlg = new OpenFileDialog { InitialDirectory = Folder, Filter = "Dibujos (*.dwg;*.vdf;*.dxf)|*.dwg;*.vdf;*.dxf|Todos los archivos (*.*)|*.*" })
                 {
                     if (dlg.ShowDialog(Owner.FindForm()) != DialogResult.OK) return false;
                     fileName = dlg.FileName;
@@ -71,7 +74,7 @@ namespace VDProLib
         public bool SaveAs(string fileName, int version)
         {
             if (string.IsNullOrEmpty(fileName))
-                using (var dlg = new SaveFileDialog { Filter = "Dibujos (*.dwg)|*.dwg|Todos los archivos (*.*)|*.*", FileName = Path.GetFileName(FileName) })
+                using (var dlg = new SaveFileDialog { InitialDirectory = Folder, Filter = "Dibujos (*.dwg)|*.dwg|Todos los archivos (*.*)|*.*", FileName = Path.GetFileName(FileName) })
                 {
                     if (dlg.ShowDialog(Owner.FindForm()) != DialogResult.OK) return false;
                     fileName = dlg.FileName;

@@ -47,19 +47,24 @@ Friend MustInherit Class Usuario
                 f.DialogResult = Respuesta
             ElseIf Respuestas.Count > 0 AndAlso f.Text = Respuestas.Peek().Key Then
                 Dim Accion = Respuestas.Dequeue().Value
-                Dim Otro As New System.Windows.Forms.Timer With {.Interval = 50}
-                AddHandler Otro.Tick, AddressOf Atender
-                Otro.Start()
-                Try
-                    Accion(f)
-                Finally
-                    Otro.Dispose()
-                End Try
+                Responder(Sub() Accion(f))
             Else
                 Contestar(f)
             End If
         Next
         Despues()
+    End Sub
+
+    ''' <summary>Does what may open windows in turn, answering them meanwhile from another timer.</summary>
+    Protected Sub Responder(ByVal Accion As Action)
+        Dim Otro As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Otro.Tick, AddressOf Atender
+        Otro.Start()
+        Try
+            Accion()
+        Finally
+            Otro.Dispose()
+        End Try
     End Sub
 
     Friend Shared Function Controles(Of T As Control)(ByVal Padre As Control) As IEnumerable(Of T)

@@ -73,7 +73,7 @@ Friend Class VdUsuario
     Protected Overrides Sub Contestar(ByVal f As Form)
         If f.Text = "Open" OrElse f.Text = "Save As" Then
             Controles(Of ComboBox)(f).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Archivo
-            Controles(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+            Responder(Sub() Controles(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick())
         End If
     End Sub
 
