@@ -161,6 +161,26 @@ Public Class VdTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EnviarAPaint_DejaElDibujoEnElPortapapeles_AbrePaint()
+        Using u As New VdUsuario
+            u.EnVd(Sub(f)
+                       Dim Antes = Diagnostics.Process.GetProcesses().Select(Function(p) p.Id).ToList()
+                       VdUsuario.Comando(f, "Enviar a paint").PerformClick()
+                       ' Mono's Clipboard.GetImage answers Nothing even in the same process, so the image is read
+                       ' where Mono's X11 clipboard keeps what it offers.
+                       Dim X11 = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+                       Dim Portapapeles = X11.GetField("Clipboard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+                       Dim Imagen As Drawing.Image = Portapapeles.GetType().GetField("image_source", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Portapapeles)
+                       Assert.Equal(f.VDraw.Size, Imagen.Size)
+                       ' Under Mono a started exe runs as mono with the exe's name among its arguments.
+                       Dim Paint = Diagnostics.Process.GetProcesses().Where(Function(p) Not Antes.Contains(p.Id)).FirstOrDefault(Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("mspaint.exe"))
+                       Assert.NotNull(Paint)
+                       Paint.Kill()
+                   End Sub)
+        End Using
+    End Sub
+
     ''' <summary>Makes the grid row of a layer the current one, as a click on it does.</summary>
     Private Shared Function Fila(ByVal Capas As Form, ByVal Capa As String) As DataGridView
         Dim Tabla = GeneralUsuario.Controles(Of DataGridView)(Capas).Single()
