@@ -173,8 +173,14 @@ Public Class VdTests
                        Dim Portapapeles = X11.GetField("Clipboard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
                        Dim Imagen As Drawing.Image = Portapapeles.GetType().GetField("image_source", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Portapapeles)
                        Assert.Equal(f.VDraw.Size, Imagen.Size)
-                       ' Under Mono a started exe runs as mono with the exe's name among its arguments.
-                       Dim Paint = Diagnostics.Process.GetProcesses().Where(Function(p) Not Antes.Contains(p.Id)).FirstOrDefault(Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("mspaint.exe"))
+                       ' Under Mono a started exe runs as mono with the exe's name among its arguments, once the
+                       ' new process has reached its exec; until then it shows its parent's command line.
+                       Dim Paint As Diagnostics.Process = Nothing
+                       Dim Hasta = Date.Now.AddSeconds(10)
+                       Do While Paint Is Nothing AndAlso Date.Now < Hasta
+                           Threading.Thread.Sleep(100)
+                           Paint = Diagnostics.Process.GetProcesses().Where(Function(p) Not Antes.Contains(p.Id)).FirstOrDefault(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("mspaint.exe"))
+                       Loop
                        Assert.NotNull(Paint)
                        Paint.Kill()
                    End Sub)
