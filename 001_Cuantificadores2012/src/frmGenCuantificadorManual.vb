@@ -125,7 +125,7 @@ Public Class frmGenCuantificadorManual
             ActivaControles()
             CargaCapas()
             Me.Text = "Mellenor Cuantificador - " & mArchivoDWG
-            VDraw.ActiveDocument.OsnapMode = 1023 + 8 + 16
+            VDraw.ActiveDocument.OsnapMode = 1023 Or 8 Or 16
         End If
     End Sub
 
@@ -334,6 +334,8 @@ Public Class frmGenCuantificadorManual
         ' Each GetHdc must be paired with ReleaseHdc before its Graphics is used again.
         g1.ReleaseHdc(hdc1)
         g2.ReleaseHdc(hdc2)
+        g1.Dispose()
+        g2.Dispose()
     End Sub
 
     Private Sub cmdOcultarPanel_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmdOcultarPanel.Click
@@ -418,6 +420,7 @@ Public Class frmGenCuantificadorManual
         If txtTamanioFuente.Text.Equals("") Then
             MessageBox.Show("El tamaño de la fuente es requerido.", "Cuantificador", MessageBoxButtons.OK, MessageBoxIcon.Information)
             e.Cancel = True
+            Exit Sub
         End If
         Try
             Convert.ToDecimal(txtTamanioFuente.Text)
