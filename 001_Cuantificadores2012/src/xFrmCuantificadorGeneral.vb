@@ -129,7 +129,10 @@ Public Class xFrmCuantificadorGeneral
 
                 ' Selection sets are cleared before the CAD references are dropped, because
                 ' LimpiaPlano needs them.
-                LimpiaPlano()
+                Try
+                    LimpiaPlano()
+                Catch
+                End Try
 
                 mAutocadApp = Nothing
                 mAutoDoc = Nothing
@@ -181,6 +184,7 @@ Public Class xFrmCuantificadorGeneral
         Dim Opcion, LayerNom As String, Selecc As Object = Nothing
         Dim Entity As Integer, Etiqueta As String
         Dim objDatos As New DllEtiquetaZaldelixNet.ClsEtiquetar
+        Dim objFrmProgreso As xFrmProgreso = Nothing
 
         Try
             Condicion1 = False
@@ -218,7 +222,7 @@ Public Class xFrmCuantificadorGeneral
             End If
             If (Condicion1 = True) Then
 
-                Dim objFrmProgreso As New xFrmProgreso
+                objFrmProgreso = New xFrmProgreso
                 Me.Hide()
                 objFrmProgreso.Show()
                 objFrmProgreso.ProgresoBarra = 0
@@ -254,7 +258,7 @@ Public Class xFrmCuantificadorGeneral
                                     ' Text tags keep the object's text string as the summary
                                     ' value, replacing any text read earlier for the same tag,
                                     ' while the detail still gets the per-object value.
-                                    If Entity = 20 Or Entity = 32 And Mid(Etiqueta, 1, 2) = "T-" Or Mid(Etiqueta, 1, 3) = "UT-" Then
+                                    If (Entity = 20 Or Entity = 32) And (Mid(Etiqueta, 1, 2) = "T-" Or Mid(Etiqueta, 1, 3) = "UT-") Then
                                         mDicResumen(Etiqueta) = Selecc.item(I).textstring
                                         mDicDetalle(Etiqueta).Add(SeleccionContado, ValorObjeto(Selecc.item(I), Etiqueta))
                                         ' mSecuencial is keyed by object id, and Add throws on a
@@ -324,6 +328,9 @@ Public Class xFrmCuantificadorGeneral
             Application.DoEvents()
 
         Catch ex As Exception
+            If objFrmProgreso IsNot Nothing Then
+                objFrmProgreso.Close()
+            End If
             MessageBox.Show("No se ha podido cuantificar, intente de nuevo" & vbCrLf & ex.Message, mSistema, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Finally
             ' The form was hidden while the progress window ran. It is shown again whether or not
@@ -357,6 +364,7 @@ Public Class xFrmCuantificadorGeneral
                 ObjExcell = GetObject(, "excel.application")
             Catch ex As Exception
                 MessageBox.Show("Error al tratar de cargar el documento de excel." & vbCrLf & ex.Message, mSistema, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                System.Threading.Thread.CurrentThread.CurrentCulture = oldCI
                 Exit Sub
             End Try
 
@@ -739,11 +747,12 @@ Public Class xFrmCuantificadorGeneral
                         ' Circumference 2πr, using a fixed constant for 2π.
                         ValorB = Objeto.radius * 6.28318528
                     ElseIf Objeto.entitytype = 16 Then 'Elipse
-                        ' This takes element 0 of the major-axis vector, made positive, as a and
+                        ' This takes the length of the major-axis vector as a and
                         ' sets b = ratio * a. Perimeter ≈ π((a+b)/2 + sqrt((a²+b²)/2)). Example:
                         ' a=4, ratio 0.5 gives b=2, ValorA=3, ValorC=sqrt(10)≈3.162, result ≈
                         ' 19.36.
                         Operacion = Objeto.majoraxis
+                        Operacion(0) = Math.Sqrt(Operacion(0) ^ 2 + Operacion(1) ^ 2 + Operacion(2) ^ 2)
                         Operacion(1) = Objeto.radiusratio
                         If Operacion(0) < 0 Then
                             Operacion(0) = Operacion(0) * (-1)
@@ -787,6 +796,7 @@ Public Class xFrmCuantificadorGeneral
                                 ValorB = Objeto.radius * 6.28318528
                             ElseIf Objeto.entitytype = 16 Then 'Elipse
                                 Operacion = Objeto.majoraxis
+                                Operacion(0) = Math.Sqrt(Operacion(0) ^ 2 + Operacion(1) ^ 2 + Operacion(2) ^ 2)
                                 Operacion(1) = Objeto.radiusratio
                                 If Operacion(0) < 0 Then
                                     Operacion(0) = Operacion(0) * (-1)
