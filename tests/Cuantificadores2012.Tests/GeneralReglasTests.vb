@@ -18,7 +18,8 @@ Public Class GeneralReglasTests
             "ELLIPSE|center=0,0|major=-4,0|ratio=0.5" & vbLf &
             "SOLID|volume=7.5|pts=0,0;1,0;1,1" & vbLf &
             "TEXT|at=0,0|text=Nota" & vbLf &
-            "ARC|center=0,0|radius=2|start=6.1086523819801535|end=0.17453292519943295" & vbLf)
+            "ARC|center=0,0|radius=2|start=6.1086523819801535|end=0.17453292519943295" & vbLf &
+            "ELLIPSE|center=0,0|major=0,-4|ratio=0.5" & vbLf)
         Environment.SetEnvironmentVariable("CAD_STANDIN_DRAWING", Dibujo)
         Objetos = CreateObject("AutoCAD.Application").ActiveDocument.ModelSpace
     End Sub
@@ -32,6 +33,8 @@ Public Class GeneralReglasTests
         ' Longitud: line, polyline (closed: its perimeter), arc, circle, ellipse; nothing for a solid or a text.
         Assert.Equal({5.0, 12.0, 2.0, 6.28318528, 0, 0}, {0, 1, 2, 3, 5, 6}.Select(Function(i) Math.Round(Valor(i, "L-X"), 8)).ToArray())
         Assert.Equal(Math.PI * (3 + Math.Sqrt(10)), Valor(4, "L-X"), 9)
+        ' An ellipse turned a quarter turn keeps its perimeter.
+        Assert.Equal(Valor(4, "L-X"), Valor(8, "L-X"), 9)
         ' Área: none for a line.
         Assert.Equal({0, 6.0, Math.PI, 8 * Math.PI}, {0, 1, 3, 4}.Select(Function(i) Valor(i, "A-X")).ToArray())
         ' Volumen only of a solid; a piece and a text count one whatever the object.
@@ -42,7 +45,7 @@ Public Class GeneralReglasTests
     <Fact>
     Public Sub ValorObjeto_PrefijosU_ValenComoSinU()
         For Each Prefijo In {"L-", "A-", "V-", "P-", "T-"}
-            For I = 0 To 7
+            For I = 0 To 8
                 Assert.Equal(Valor(I, Prefijo & "X"), Valor(I, "U" & Prefijo & "X"))
             Next
         Next

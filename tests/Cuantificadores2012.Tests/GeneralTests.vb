@@ -29,6 +29,8 @@ Public Class GeneralTests
     <Fact>
     Public Sub Cuantificar_PlanoCompleto_Seleccion_OpcionInvalida()
         Using u As New GeneralUsuario
+            ' A line tagged UT- is not a text: it counts one, as a piece does.
+            File.AppendAllText(u.Dibujo, "LINE|pts=0,9;1,9|xdata=1001:CUANTIFICADOR;1000:;1000:;1000:;1000:;1070:1;1000:UT-MARCA" & vbLf)
             u.EnGeneral(Sub(f)
                             GeneralUsuario.Pulsar(f.xBtnConectarConAutocad)
 
@@ -36,12 +38,13 @@ Public Class GeneralTests
                             GeneralUsuario.Pulsar(f.xBtnCuantificar)
                             Assert.Contains("Se ha cuantificado exitosamente!", u.Mensajes.Last())
                             Dim Resumen = GeneralUsuario.Filas(f.GridResumen)
-                            Assert.Equal({"L-MURO", "A-LOSA", "P-PUERTA", "T-NOTA"}, Resumen.Select(Function(r) CStr(r("Nombre"))).ToArray())
+                            Assert.Equal({"L-MURO", "A-LOSA", "P-PUERTA", "T-NOTA", "UT-MARCA"}, Resumen.Select(Function(r) CStr(r("Nombre"))).ToArray())
                             Assert.Equal(4 + 3 + 2 * 20 * Math.PI / 180, CDbl(Resumen(0)("Cantidad")), 9)
-                            Assert.Equal({3, 1, 2, 1}, Resumen.Select(Function(r) CInt(r("NoObjetos"))).ToArray())
+                            Assert.Equal({3, 1, 2, 1, 1}, Resumen.Select(Function(r) CInt(r("NoObjetos"))).ToArray())
                             Assert.Equal(20.0, CDbl(Resumen(1)("Cantidad")), 9)
                             Assert.Equal(2.0, CDbl(Resumen(2)("Cantidad")))
                             Assert.Equal("Ver detalle", Resumen(3)("Cantidad"))
+                            Assert.Equal(1.0, CDbl(Resumen(4)("Cantidad")))
 
                             Dim Detalle = GeneralUsuario.Filas(f.GridDetalle)
                             Assert.Equal({"MURO-1", "MURO-2", "MURO-3"}, Detalle.Select(Function(r) CStr(r("Secuencial"))).ToArray())
@@ -82,8 +85,12 @@ Public Class GeneralTests
                             u.Teclear("P")
                             GeneralUsuario.Pulsar(f.xBtnCuantificar)
 
+                            Dim Cultura = Threading.Thread.CurrentThread.CurrentCulture
+                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-MX")
                             GeneralUsuario.Pulsar(f.xBtnEnviarAExcel)
                             Assert.Contains("Error al tratar de cargar el documento de excel.", u.Mensajes.Last())
+                            Assert.Equal("es-MX", Threading.Thread.CurrentThread.CurrentCulture.Name)
+                            Threading.Thread.CurrentThread.CurrentCulture = Cultura
 
                             Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Libro)
                             GeneralUsuario.Pulsar(f.xBtnEnviarAExcel)

@@ -119,6 +119,7 @@ Public Class VdTests
     <InlineData("txtSecuencial", "", "El secuencial es requerido.")>
     <InlineData("txtSecuencial", "0", "El secuencial debe ser un número entero mayor a cero.")>
     <InlineData("txtSecuencial", "1.5", "El secuencial debe ser un número entero.")>
+    <InlineData("txtTamanioFuente", "", "El tamaño de la fuente es requerido.")>
     <InlineData("txtTamanioFuente", "dos", "El tamaño de la fuente debe ser un número.")>
     Public Sub CampoInvalido_DaSuMensajeYRetieneElFoco(ByVal Campo As String, ByVal Texto As String, ByVal Mensaje As String)
         Using u As New VdUsuario
