@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 4 to 8: the General quantifier, opened from the menu, on the stand-in CAD and Excel, with
+''' The General quantifier: opened from the menu, on the stand-in CAD and Excel, with
 ''' every dialog answered as a user would.
 ''' </summary>
 Public Class GeneralTests

@@ -7,7 +7,7 @@
 Friend Class GeneralUsuario
     Inherits Usuario
 
-    ''' <summary>The drawing of issue 6's try: each tag on the objects it names.</summary>
+    ''' <summary>The drawing: each tag on the objects it names.</summary>
     Friend Const Plano As String =
         "LAYER|name=MUROS|on=1" & vbLf &
         "LAYER|name=OCULTA|on=0" & vbLf &

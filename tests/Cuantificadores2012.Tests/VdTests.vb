@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 9 and 10: Cuantificador VD (frmGenCuantificadorManual) and its Capas (frmGenCapas), opened
+''' Cuantificador VD (frmGenCuantificadorManual) and its Capas (frmGenCapas), opened
 ''' from the menu, on the VectorDraw and Excel stand-ins, with every dialog answered as a user would.
 ''' </summary>
 Public Class VdTests

@@ -10,7 +10,7 @@ Imports System.Reflection
 Friend Class VdUsuario
     Inherits Usuario
 
-    ''' <summary>Issue 5's drawing: two lines and a closed polyline on MUROS, a text on layer 0.</summary>
+    ''' <summary>The drawing: two lines and a closed polyline on MUROS, a text on layer 0.</summary>
     Friend Const Plano As String =
         "LAYER|name=MUROS" & vbLf &
         "LINE|layer=MUROS|pts=0,0;10,0" & vbLf &
