@@ -52,7 +52,6 @@ namespace PuWinPlusa
 									catch (Exception ex)
 									{
 										ProjectData.SetProjectError(ex);
-										Exception ex2 = ex;
 										MessageBox.Show("No se puede actualizar la versión porque está ejecutando otra instancia de precios unitarios Win+. Cierre todas las ejecuciones de precios unitarios que tenga y vuelva a correr el programa para que se pueda actualizar.", "Mellenor");
 										ProjectData.ClearProjectError();
 										return;
@@ -82,8 +81,7 @@ namespace PuWinPlusa
 			catch (Exception ex3)
 			{
 				ProjectData.SetProjectError(ex3);
-				Exception ex4 = ex3;
-				MessageBox.Show("Error en main: " + ex4.Message + "\r\n" + ex4.StackTrace);
+				MessageBox.Show("Error en main: " + ex3.Message + "\r\n" + ex3.StackTrace);
 				ProjectData.ClearProjectError();
 			}
 			try
@@ -100,7 +98,6 @@ namespace PuWinPlusa
 			catch (Exception ex5)
 			{
 				ProjectData.SetProjectError(ex5);
-				Exception ex6 = ex5;
 				MessageBox.Show("Error al ejecutar Precios Unitarios Win+. Probablemente no existe el archivo ejecutable.", "Mellenor");
 				ProjectData.ClearProjectError();
 			}
