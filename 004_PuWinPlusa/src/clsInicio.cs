@@ -126,24 +126,24 @@ namespace PuWinPlusa
 
 		public static string LeeRegistry(string Sistema, string Llave, string ValorDefault = "", bool CurrentUser = true)
 		{
-			RegistryKey X;
+			RegistryKey Clave;
 			if (CurrentUser)
 			{
-				X = Registry.CurrentUser.OpenSubKey("Software\\Mellenor\\" + Sistema);
+				Clave = Registry.CurrentUser.OpenSubKey("Software\\Mellenor\\" + Sistema);
 			}
 			else
 			{
-				X = Registry.LocalMachine.OpenSubKey("Software\\Mellenor\\" + Sistema);
+				Clave = Registry.LocalMachine.OpenSubKey("Software\\Mellenor\\" + Sistema);
 			}
-			if (X == null)
+			if (Clave == null)
 			{
 				return ValorDefault;
 			}
-			if (X.GetValue(Llave) == null)
+			if (Clave.GetValue(Llave) == null)
 			{
 				return ValorDefault;
 			}
-			return Conversions.ToString(X.GetValue(Llave));
+			return Conversions.ToString(Clave.GetValue(Llave));
 		}
 	}
 }
