@@ -12,11 +12,9 @@ namespace DllEtiquetaZaldelixNet {
 
         public string ObtenTexto(ref object MiObjeto) {
             VBZWA.ZaldelixText llMiObjeto = default;
-            string ret = null;
             // Throws InvalidCastException unless MiObjeto is a text entity.
             llMiObjeto = (VBZWA.ZaldelixText)MiObjeto;
-            ret = llMiObjeto.TextString.Trim();
-            return ret;
+            return llMiObjeto.TextString.Trim();
         }
 
 
@@ -25,9 +23,7 @@ namespace DllEtiquetaZaldelixNet {
             llapp = (VBZWA.ZaldelixApplication)app;
 
             VBZWA.ZaldelixSelectionSet MiJuegoSeleccion = default;
-            VBZWA.ZaldelixSelectionSet miColJuegosSeleccion = default;
-            foreach (VBZWA.ZaldelixSelectionSet miColJuegosSeleccion_loopVariable in llapp.ActiveDocument.SelectionSets) {
-                miColJuegosSeleccion = miColJuegosSeleccion_loopVariable;
+            foreach (VBZWA.ZaldelixSelectionSet miColJuegosSeleccion in llapp.ActiveDocument.SelectionSets) {
                 llapp.ActiveDocument.SelectionSets.Item(miColJuegosSeleccion.Name).Delete();
             }
 
