@@ -754,9 +754,6 @@ Public Class xFrmCuantificadorGeneral
                         Operacion = Objeto.majoraxis
                         Operacion(0) = Math.Sqrt(Operacion(0) ^ 2 + Operacion(1) ^ 2 + Operacion(2) ^ 2)
                         Operacion(1) = Objeto.radiusratio
-                        If Operacion(0) < 0 Then
-                            Operacion(0) = Operacion(0) * (-1)
-                        End If
                         Operacion(2) = Operacion(1) * Operacion(0)
                         ValorA = (Operacion(0) + Operacion(2)) / 2
                         ValorC = Math.Sqrt((Operacion(0) ^ 2 + Operacion(2) ^ 2) / 2)
@@ -798,9 +795,6 @@ Public Class xFrmCuantificadorGeneral
                                 Operacion = Objeto.majoraxis
                                 Operacion(0) = Math.Sqrt(Operacion(0) ^ 2 + Operacion(1) ^ 2 + Operacion(2) ^ 2)
                                 Operacion(1) = Objeto.radiusratio
-                                If Operacion(0) < 0 Then
-                                    Operacion(0) = Operacion(0) * (-1)
-                                End If
                                 Operacion(2) = Operacion(1) * Operacion(0)
                                 ValorA = (Operacion(0) + Operacion(2)) / 2
                                 ValorC = Math.Sqrt((Operacion(0) ^ 2 + Operacion(2) ^ 2) / 2)
