@@ -14,27 +14,27 @@ namespace ZaldeLix {
     [Guid("E4713C54-79A4-43F0-97DE-635B58E8E6F6")]
     public interface IIcadLeader : IIcadEntity {
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [DispId(0x60020205)]
+        [DispId(0x60020005)]
         int _handitem();
         /// <summary>
         /// The type and data arrays are passed by ref as variants, so the callee fills them in and
         /// the caller reads back whatever arrays it sets.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [DispId(0x60020206)]
+        [DispId(0x60020006)]
         void GetXData([In][MarshalAs(UnmanagedType.BStr)] string AppName, [In][Out][MarshalAs(UnmanagedType.Struct)] ref object TypeArray, [In][Out][MarshalAs(UnmanagedType.Struct)] ref object DataArray);
         /// <summary>
         /// Both arguments are marshalled as variants; the shown signature does not tie their
         /// lengths to each other.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [DispId(0x60020207)]
+        [DispId(0x60020007)]
         void SetXData([In][MarshalAs(UnmanagedType.Struct)] object TypeArray, [In][MarshalAs(UnmanagedType.Struct)] object DataArray);
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [DispId(0x60020208)]
+        [DispId(0x60020008)]
         void Delete();
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [DispId(0x6002020A)]
+        [DispId(0x6002000A)]
         [return: MarshalAs(UnmanagedType.Interface)]
         ZaldelixDictionary GetExtensionDictionary();
         /// <summary>
