@@ -30,6 +30,10 @@ Public Class VdTests
                        Assert.Equal(10.46, f.ObjExcel.Cells(2, 2).Value)
                        Assert.Equal("cim-1", f.ObjExcel.Cells(2, 1).Value)
                        Assert.Equal(3, f.ObjExcel.ActiveCell.Row)
+
+                       Environment.SetEnvironmentVariable("EXCEL_STANDIN_WORKBOOK", Nothing)
+                       VdUsuario.Clic(f, 8, 5.05)
+                       Assert.Contains("Ocurrió un error al exportar la cuantificación.", u.Mensajes.Last())
                    End Sub)
         End Using
     End Sub
