@@ -680,15 +680,11 @@ Public Class frmGenCuantificadorManual
             mObjExcel.Cells(Fila, Columna).Value = System.Math.Round(Presicion + 0.0000001D, Valor)
             mObjExcel.Cells(Fila, Columna - 1).Value = Texto
             mObjExcel.ActiveCell.Offset(1, 0).Activate()
-        Catch ex As System.Runtime.InteropServices.COMException
-            ' Any other COM error gets the general message.
-            If ex.ErrorCode = -2146827284 Then
-                'Se genera cuando la celda donde se quiere escribir la información está bloqueada.
-                MessageBox.Show("Ocurrió un error al exportar la cuantificación." & vbCrLf & _
-                                "Verifique que no este bloqueada la celda.", "Cuantificador", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Else
-                MessageBox.Show("Ocurrió un error al exportar la cuantificación.", "Cuantificador", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            End If
+        Catch ex As System.Runtime.InteropServices.COMException When ex.ErrorCode = -2146827284
+            ' Any other COM error gets the general message below.
+            'Se genera cuando la celda donde se quiere escribir la información está bloqueada.
+            MessageBox.Show("Ocurrió un error al exportar la cuantificación." & vbCrLf & _
+                            "Verifique que no este bloqueada la celda.", "Cuantificador", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Ocurrió un error al exportar la cuantificación.", "Cuantificador", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
